@@ -1,0 +1,424 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    'Das Formular überschreibt den Löschvorgang, um die Komponentenliste zu bereinigen.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Wird vom Windows Form-Designer benötigt.
+    Private components As System.ComponentModel.IContainer
+
+    'Hinweis: Die folgende Prozedur ist für den Windows Form-Designer erforderlich.
+    'Das Bearbeiten ist mit dem Windows Form-Designer möglich.  
+    'Das Bearbeiten mit dem Code-Editor ist nicht möglich.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
+        Me.ColorDialog1 = New System.Windows.Forms.ColorDialog
+        Me.FontDialog1 = New System.Windows.Forms.FontDialog
+        Me.RichTextBox1 = New System.Windows.Forms.RichTextBox
+        Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
+        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripDropDownButton
+        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripDropDownButton
+        Me.ToolStripDropDownButton1 = New System.Windows.Forms.ToolStripDropDownButton
+        Me.ToolStripDropDownButton2 = New System.Windows.Forms.ToolStripButton
+        Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
+        Me.ToolStrip2 = New System.Windows.Forms.ToolStrip
+        Me.NeuToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ÖffnenToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.SpeichernToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.DruckenToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.toolStripSeparator = New System.Windows.Forms.ToolStripSeparator
+        Me.AusschneidenToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.KopierenToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.EinfügenToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.toolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.HilfeToolStripButton = New System.Windows.Forms.ToolStripButton
+        Me.ÖffnenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SpeichernToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SchließenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SusToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator
+        Me.DruckenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SusToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator
+        Me.KopierenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.EinfügenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AusschneidenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SusToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator
+        Me.RückgängigToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.WiederherstellenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SchriftfarbeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SchriftartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.HintergrundfarbeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.SusToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator
+        Me.PrintDialog1 = New System.Windows.Forms.PrintDialog
+        Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
+        Me.AllesAuasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripDropDownButton3 = New System.Windows.Forms.ToolStripDropDownButton
+        Me.ExtrasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
+        Me.ToolStrip1.SuspendLayout()
+        Me.ToolStrip2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'RichTextBox1
+        '
+        Me.RichTextBox1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.RichTextBox1.Font = New System.Drawing.Font("Times New Roman", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RichTextBox1.Location = New System.Drawing.Point(0, 53)
+        Me.RichTextBox1.Name = "RichTextBox1"
+        Me.RichTextBox1.Size = New System.Drawing.Size(754, 389)
+        Me.RichTextBox1.TabIndex = 0
+        Me.RichTextBox1.Text = ""
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripDropDownButton1, Me.ToolStripDropDownButton3, Me.ToolStripSeparator2, Me.ToolStripDropDownButton2})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(754, 25)
+        Me.ToolStrip1.TabIndex = 1
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'ToolStripButton1
+        '
+        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ÖffnenToolStripMenuItem, Me.SpeichernToolStripMenuItem, Me.SusToolStripMenuItem, Me.DruckenToolStripMenuItem, Me.SusToolStripMenuItem1, Me.SchließenToolStripMenuItem})
+        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
+        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton1.Name = "ToolStripButton1"
+        Me.ToolStripButton1.Size = New System.Drawing.Size(45, 22)
+        Me.ToolStripButton1.Text = "Datei"
+        '
+        'ToolStripButton2
+        '
+        Me.ToolStripButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KopierenToolStripMenuItem, Me.EinfügenToolStripMenuItem, Me.AusschneidenToolStripMenuItem, Me.AllesAuasToolStripMenuItem, Me.SusToolStripMenuItem2, Me.RückgängigToolStripMenuItem, Me.WiederherstellenToolStripMenuItem})
+        Me.ToolStripButton2.Image = CType(resources.GetObject("ToolStripButton2.Image"), System.Drawing.Image)
+        Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton2.Name = "ToolStripButton2"
+        Me.ToolStripButton2.Size = New System.Drawing.Size(72, 22)
+        Me.ToolStripButton2.Text = "Bearbeiten"
+        '
+        'ToolStripDropDownButton1
+        '
+        Me.ToolStripDropDownButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SchriftfarbeToolStripMenuItem, Me.SchriftartToolStripMenuItem, Me.SusToolStripMenuItem3, Me.HintergrundfarbeToolStripMenuItem})
+        Me.ToolStripDropDownButton1.Image = CType(resources.GetObject("ToolStripDropDownButton1.Image"), System.Drawing.Image)
+        Me.ToolStripDropDownButton1.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
+        Me.ToolStripDropDownButton1.Size = New System.Drawing.Size(54, 22)
+        Me.ToolStripDropDownButton1.Text = "Format"
+        '
+        'ToolStripDropDownButton2
+        '
+        Me.ToolStripDropDownButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripDropDownButton2.Image = CType(resources.GetObject("ToolStripDropDownButton2.Image"), System.Drawing.Image)
+        Me.ToolStripDropDownButton2.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripDropDownButton2.Name = "ToolStripDropDownButton2"
+        Me.ToolStripDropDownButton2.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripDropDownButton2.Text = "?"
+        '
+        'OpenFileDialog1
+        '
+        Me.OpenFileDialog1.FileName = "OpenFileDialog1"
+        '
+        'ToolStrip2
+        '
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NeuToolStripButton, Me.ÖffnenToolStripButton, Me.SpeichernToolStripButton, Me.DruckenToolStripButton, Me.toolStripSeparator, Me.AusschneidenToolStripButton, Me.KopierenToolStripButton, Me.EinfügenToolStripButton, Me.toolStripSeparator1, Me.HilfeToolStripButton})
+        Me.ToolStrip2.Location = New System.Drawing.Point(0, 25)
+        Me.ToolStrip2.Name = "ToolStrip2"
+        Me.ToolStrip2.Size = New System.Drawing.Size(754, 25)
+        Me.ToolStrip2.TabIndex = 2
+        Me.ToolStrip2.Text = "ToolStrip2"
+        '
+        'NeuToolStripButton
+        '
+        Me.NeuToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.NeuToolStripButton.Image = CType(resources.GetObject("NeuToolStripButton.Image"), System.Drawing.Image)
+        Me.NeuToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.NeuToolStripButton.Name = "NeuToolStripButton"
+        Me.NeuToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.NeuToolStripButton.Text = "Neu"
+        '
+        'ÖffnenToolStripButton
+        '
+        Me.ÖffnenToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ÖffnenToolStripButton.Image = CType(resources.GetObject("ÖffnenToolStripButton.Image"), System.Drawing.Image)
+        Me.ÖffnenToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ÖffnenToolStripButton.Name = "ÖffnenToolStripButton"
+        Me.ÖffnenToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.ÖffnenToolStripButton.Text = "Öffnen"
+        '
+        'SpeichernToolStripButton
+        '
+        Me.SpeichernToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.SpeichernToolStripButton.Image = CType(resources.GetObject("SpeichernToolStripButton.Image"), System.Drawing.Image)
+        Me.SpeichernToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.SpeichernToolStripButton.Name = "SpeichernToolStripButton"
+        Me.SpeichernToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.SpeichernToolStripButton.Text = "Speichern"
+        '
+        'DruckenToolStripButton
+        '
+        Me.DruckenToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.DruckenToolStripButton.Image = CType(resources.GetObject("DruckenToolStripButton.Image"), System.Drawing.Image)
+        Me.DruckenToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.DruckenToolStripButton.Name = "DruckenToolStripButton"
+        Me.DruckenToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.DruckenToolStripButton.Text = "Drucken"
+        '
+        'toolStripSeparator
+        '
+        Me.toolStripSeparator.Name = "toolStripSeparator"
+        Me.toolStripSeparator.Size = New System.Drawing.Size(6, 25)
+        '
+        'AusschneidenToolStripButton
+        '
+        Me.AusschneidenToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.AusschneidenToolStripButton.Image = CType(resources.GetObject("AusschneidenToolStripButton.Image"), System.Drawing.Image)
+        Me.AusschneidenToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.AusschneidenToolStripButton.Name = "AusschneidenToolStripButton"
+        Me.AusschneidenToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.AusschneidenToolStripButton.Text = "Ausschneiden"
+        '
+        'KopierenToolStripButton
+        '
+        Me.KopierenToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.KopierenToolStripButton.Image = CType(resources.GetObject("KopierenToolStripButton.Image"), System.Drawing.Image)
+        Me.KopierenToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.KopierenToolStripButton.Name = "KopierenToolStripButton"
+        Me.KopierenToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.KopierenToolStripButton.Text = "Kopieren"
+        '
+        'EinfügenToolStripButton
+        '
+        Me.EinfügenToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.EinfügenToolStripButton.Image = CType(resources.GetObject("EinfügenToolStripButton.Image"), System.Drawing.Image)
+        Me.EinfügenToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.EinfügenToolStripButton.Name = "EinfügenToolStripButton"
+        Me.EinfügenToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.EinfügenToolStripButton.Text = "Einfügen"
+        '
+        'toolStripSeparator1
+        '
+        Me.toolStripSeparator1.Name = "toolStripSeparator1"
+        Me.toolStripSeparator1.Size = New System.Drawing.Size(6, 25)
+        '
+        'HilfeToolStripButton
+        '
+        Me.HilfeToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.HilfeToolStripButton.Image = CType(resources.GetObject("HilfeToolStripButton.Image"), System.Drawing.Image)
+        Me.HilfeToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.HilfeToolStripButton.Name = "HilfeToolStripButton"
+        Me.HilfeToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.HilfeToolStripButton.Text = "Info"
+        '
+        'ÖffnenToolStripMenuItem
+        '
+        Me.ÖffnenToolStripMenuItem.Name = "ÖffnenToolStripMenuItem"
+        Me.ÖffnenToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ÖffnenToolStripMenuItem.Text = "Öffnen"
+        '
+        'SpeichernToolStripMenuItem
+        '
+        Me.SpeichernToolStripMenuItem.Name = "SpeichernToolStripMenuItem"
+        Me.SpeichernToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.SpeichernToolStripMenuItem.Text = "Speichern"
+        '
+        'SchließenToolStripMenuItem
+        '
+        Me.SchließenToolStripMenuItem.Name = "SchließenToolStripMenuItem"
+        Me.SchließenToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.SchließenToolStripMenuItem.Text = "Schließen"
+        '
+        'SusToolStripMenuItem
+        '
+        Me.SusToolStripMenuItem.Name = "SusToolStripMenuItem"
+        Me.SusToolStripMenuItem.Size = New System.Drawing.Size(149, 6)
+        '
+        'DruckenToolStripMenuItem
+        '
+        Me.DruckenToolStripMenuItem.Name = "DruckenToolStripMenuItem"
+        Me.DruckenToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.DruckenToolStripMenuItem.Text = "Drucken"
+        '
+        'SusToolStripMenuItem1
+        '
+        Me.SusToolStripMenuItem1.Name = "SusToolStripMenuItem1"
+        Me.SusToolStripMenuItem1.Size = New System.Drawing.Size(149, 6)
+        '
+        'KopierenToolStripMenuItem
+        '
+        Me.KopierenToolStripMenuItem.Name = "KopierenToolStripMenuItem"
+        Me.KopierenToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
+        Me.KopierenToolStripMenuItem.Text = "Kopieren"
+        '
+        'EinfügenToolStripMenuItem
+        '
+        Me.EinfügenToolStripMenuItem.Name = "EinfügenToolStripMenuItem"
+        Me.EinfügenToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
+        Me.EinfügenToolStripMenuItem.Text = "Einfügen"
+        '
+        'AusschneidenToolStripMenuItem
+        '
+        Me.AusschneidenToolStripMenuItem.Name = "AusschneidenToolStripMenuItem"
+        Me.AusschneidenToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
+        Me.AusschneidenToolStripMenuItem.Text = "Ausschneiden"
+        '
+        'SusToolStripMenuItem2
+        '
+        Me.SusToolStripMenuItem2.Name = "SusToolStripMenuItem2"
+        Me.SusToolStripMenuItem2.Size = New System.Drawing.Size(163, 6)
+        '
+        'RückgängigToolStripMenuItem
+        '
+        Me.RückgängigToolStripMenuItem.Name = "RückgängigToolStripMenuItem"
+        Me.RückgängigToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
+        Me.RückgängigToolStripMenuItem.Text = "Rückgängig"
+        '
+        'WiederherstellenToolStripMenuItem
+        '
+        Me.WiederherstellenToolStripMenuItem.Name = "WiederherstellenToolStripMenuItem"
+        Me.WiederherstellenToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
+        Me.WiederherstellenToolStripMenuItem.Text = "Wiederherstellen"
+        '
+        'SchriftfarbeToolStripMenuItem
+        '
+        Me.SchriftfarbeToolStripMenuItem.Name = "SchriftfarbeToolStripMenuItem"
+        Me.SchriftfarbeToolStripMenuItem.Size = New System.Drawing.Size(168, 22)
+        Me.SchriftfarbeToolStripMenuItem.Text = "Schriftfarbe"
+        '
+        'SchriftartToolStripMenuItem
+        '
+        Me.SchriftartToolStripMenuItem.Name = "SchriftartToolStripMenuItem"
+        Me.SchriftartToolStripMenuItem.Size = New System.Drawing.Size(168, 22)
+        Me.SchriftartToolStripMenuItem.Text = "Schriftart"
+        '
+        'HintergrundfarbeToolStripMenuItem
+        '
+        Me.HintergrundfarbeToolStripMenuItem.Name = "HintergrundfarbeToolStripMenuItem"
+        Me.HintergrundfarbeToolStripMenuItem.Size = New System.Drawing.Size(168, 22)
+        Me.HintergrundfarbeToolStripMenuItem.Text = "Hintergrundfarbe"
+        '
+        'SusToolStripMenuItem3
+        '
+        Me.SusToolStripMenuItem3.Name = "SusToolStripMenuItem3"
+        Me.SusToolStripMenuItem3.Size = New System.Drawing.Size(165, 6)
+        '
+        'PrintDialog1
+        '
+        Me.PrintDialog1.UseEXDialog = True
+        '
+        'AllesAuasToolStripMenuItem
+        '
+        Me.AllesAuasToolStripMenuItem.Name = "AllesAuasToolStripMenuItem"
+        Me.AllesAuasToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
+        Me.AllesAuasToolStripMenuItem.Text = "Alles Auswählen"
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripDropDownButton3
+        '
+        Me.ToolStripDropDownButton3.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripDropDownButton3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExtrasToolStripMenuItem})
+        Me.ToolStripDropDownButton3.Image = CType(resources.GetObject("ToolStripDropDownButton3.Image"), System.Drawing.Image)
+        Me.ToolStripDropDownButton3.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripDropDownButton3.Name = "ToolStripDropDownButton3"
+        Me.ToolStripDropDownButton3.Size = New System.Drawing.Size(51, 22)
+        Me.ToolStripDropDownButton3.Text = "Extras"
+        '
+        'ExtrasToolStripMenuItem
+        '
+        Me.ExtrasToolStripMenuItem.Name = "ExtrasToolStripMenuItem"
+        Me.ExtrasToolStripMenuItem.Size = New System.Drawing.Size(248, 22)
+        Me.ExtrasToolStripMenuItem.Text = "HTML Tester (Internet Explorer 8)"
+        '
+        'NotifyIcon1
+        '
+        Me.NotifyIcon1.BalloonTipIcon = System.Windows.Forms.ToolTipIcon.Info
+        Me.NotifyIcon1.BalloonTipText = "Programm wir ausgeführt."
+        Me.NotifyIcon1.BalloonTipTitle = "sys™ SimpleWriter"
+        Me.NotifyIcon1.Text = "NotifyIcon1"
+        Me.NotifyIcon1.Visible = True
+        '
+        'Form1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(754, 441)
+        Me.Controls.Add(Me.ToolStrip2)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Controls.Add(Me.RichTextBox1)
+        Me.Name = "Form1"
+        Me.Text = "sys™ SimpleWriter"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ToolStrip2.ResumeLayout(False)
+        Me.ToolStrip2.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents FontDialog1 As System.Windows.Forms.FontDialog
+    Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents NeuToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ÖffnenToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SpeichernToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DruckenToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AusschneidenToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents KopierenToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents EinfügenToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents toolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HilfeToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpeichernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SusToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SchließenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DruckenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SusToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents KopierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EinfügenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AusschneidenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SusToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RückgängigToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WiederherstellenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SchriftfarbeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SchriftartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SusToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents HintergrundfarbeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents AllesAuasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton3 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ExtrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
+
+End Class

@@ -1,0 +1,25 @@
+Public Class Form2
+
+    Private Sub HrgfgToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HrgfgToolStripMenuItem.Click
+        Dim open As New OpenFileDialog
+        Dim initialpath As String = open.InitialDirectory.ToString
+
+        ' Only an OK result loads a page; cancelling or closing the dialog falls through to the
+        ' message below.
+        If open.ShowDialog = Windows.Forms.DialogResult.OK Then
+            If Not open.Filter = "*.html" Or Not open.Filter = "*.html" Or Not open.Filter = "*.html" Then
+            With open
+
+            WebBrowser1.Navigate(initialpath + open.FileName)
+
+            open.Dispose()
+
+            End With
+            End If
+        Else
+            MsgBox("Sie müssen eine *.html Datei öffnen um diese *.html Datei zu testen.")
+        End If
+
+
+    End Sub
+End Class
