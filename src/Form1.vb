@@ -210,6 +210,52 @@ Public Class Form1
     End Sub
 
     Private Sub NotifyIcon1_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles NotifyIcon1.MouseDoubleClick
+        Show()
+        If WindowState = FormWindowState.Minimized Then
+            WindowState = FormWindowState.Normal
+        End If
+        Activate()
 
     End Sub
+
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' The tray icon has no icon of its own in the designer; without one it never appears.
+        NotifyIcon1.Icon = Icon
+        NotifyIcon1.ShowBalloonTip(3000)
+
+    End Sub
+
+    Private Sub HilfeToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HilfeToolStripButton.Click
+        MsgBox(Text)
+
+    End Sub
+
+    Private Sub ToolStripDropDownButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripDropDownButton2.Click
+        MsgBox(Text)
+
+    End Sub
+
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        ' Prints what fits inside the margins from where the last page stopped; the rest goes
+        ' on a further page.
+        ' Mono measures text on a printer page in points whatever the page unit, so the page is
+        ' measured and drawn in points; the margins come in hundredths of an inch.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        Dim margins As New RectangleF(e.MarginBounds.X * 0.72F, e.MarginBounds.Y * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
+        Dim format As New StringFormat(StringFormatFlags.LineLimit)
+        Dim rest As String = RichTextBox1.Text.Substring(printedChars)
+        Dim chars, lines As Integer
+        e.Graphics.MeasureString(rest, RichTextBox1.Font, margins.Size, format, chars, lines)
+        Using brush As New SolidBrush(RichTextBox1.ForeColor)
+            e.Graphics.DrawString(rest.Substring(0, chars), RichTextBox1.Font, brush, margins, format)
+        End Using
+        printedChars += chars
+        e.HasMorePages = printedChars < RichTextBox1.Text.Length
+        If Not e.HasMorePages Then
+            printedChars = 0
+        End If
+
+    End Sub
+
+    Private printedChars As Integer
 End Class

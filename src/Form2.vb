@@ -22,4 +22,8 @@ Public Class Form2
 
 
     End Sub
+
+    Private Sub SchließenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchließenToolStripMenuItem.Click
+        Close()
+    End Sub
 End Class
