@@ -44,7 +44,7 @@ Module Dialogs
     Function ChooseFile(ByVal name As String) As Action(Of Form)
         Return Sub(dialog)
                    dialog.ActiveControl.Text = name
-                   dialog.AcceptButton.PerformClick()
+                   Confirm(dialog)
                End Sub
     End Function
 
