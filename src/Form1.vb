@@ -29,6 +29,7 @@ Public Class Form1
                 End If
             End If
         Catch ex As Exception
+            MsgBox("Die Datei konnte nicht geöffnet werden: " & ex.Message)
         End Try
     End Sub
 
@@ -47,6 +48,7 @@ Public Class Form1
                 End If
             End If
         Catch ex As Exception
+            MsgBox("Die Datei konnte nicht gespeichert werden: " & ex.Message)
         End Try
     End Sub
 
@@ -82,6 +84,7 @@ Public Class Form1
                 End If
             End If
         Catch ex As Exception
+            MsgBox("Die Datei konnte nicht geöffnet werden: " & ex.Message)
         End Try
     End Sub
 
@@ -99,6 +102,7 @@ Public Class Form1
                 End If
             End If
         Catch ex As Exception
+            MsgBox("Die Datei konnte nicht gespeichert werden: " & ex.Message)
         End Try
 
 

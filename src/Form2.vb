@@ -4,21 +4,20 @@ Public Class Form2
         Dim open As New OpenFileDialog
         Dim initialpath As String = open.InitialDirectory.ToString
 
-        ' Only an OK result loads a page; cancelling or closing the dialog falls through to the
-        ' message below.
+        ' Only an .html file chosen with OK loads a page; cancelling or closing the dialog falls
+        ' through to the message below.
         If open.ShowDialog = Windows.Forms.DialogResult.OK Then
-            If Not open.Filter = "*.html" Or Not open.Filter = "*.html" Or Not open.Filter = "*.html" Then
+            If IO.Path.GetExtension(open.FileName).ToLower() = ".html" Then
             With open
 
             WebBrowser1.Navigate(initialpath + open.FileName)
-
-            open.Dispose()
 
             End With
             End If
         Else
             MsgBox("Sie müssen eine *.html Datei öffnen um diese *.html Datei zu testen.")
         End If
+        open.Dispose()
 
 
     End Sub

@@ -15,8 +15,8 @@ Module Dialogs
     End Function
 
     ''' <summary>
-    ''' Runs click; each modal form that opens meanwhile is handed to the next answer. The timer
-    ''' ticks inside the dialog's own message loop.
+    ''' Runs click; each modal form that opens meanwhile, the newest first, is handed to the next
+    ''' answer. The timer ticks inside the dialog's own message loop.
     ''' </summary>
     Sub Answer(ByVal click As Action, ByVal ParamArray answers() As Action(Of Form))
         Dim answered As Integer
@@ -26,7 +26,6 @@ Module Dialogs
                                    For Each open As Form In Application.OpenForms
                                        If open.Modal AndAlso open.Visible Then
                                            dialog = open
-                                           Exit For
                                        End If
                                    Next
                                    If dialog IsNot Nothing AndAlso answered < answers.Length Then
@@ -40,11 +39,14 @@ Module Dialogs
         Assert.Equal(answers.Length, answered)
     End Sub
 
-    ''' <summary>Types a name into a file dialog's file name box and presses Open or Save.</summary>
+    ''' <summary>
+    ''' Types a name into a file dialog's file name box and presses Open or Save after the tick, so
+    ''' that the timer can answer a prompt that this raises.
+    ''' </summary>
     Function ChooseFile(ByVal name As String) As Action(Of Form)
         Return Sub(dialog)
                    dialog.ActiveControl.Text = name
-                   Confirm(dialog)
+                   dialog.BeginInvoke(New Action(Sub() Confirm(dialog)))
                End Sub
     End Function
 

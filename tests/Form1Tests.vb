@@ -92,6 +92,14 @@ Public Class Form1Tests
                         Assert.Equal("rot", written.TrimEnd())
                     End If
                 Next
+
+                ' A file that can't be written, here one locked by another stream, is reported.
+                Dim locked = Path.Combine(folder, "gesperrt.txt")
+                Using lock = File.Open(locked, FileMode.Create, FileAccess.ReadWrite, FileShare.None)
+                    Dim message As String = Nothing
+                    Answer(AddressOf speichern.PerformClick, ChooseFile(locked), AddressOf Confirm, ReadMessage(Sub(m) message = m))
+                    Assert.StartsWith("Die Datei konnte nicht gespeichert werden", message)
+                End Using
             Next
         End Using
     End Sub
