@@ -25,9 +25,9 @@ Partial Class Form2
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form2))
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
         Me.ToolStripDropDownButton1 = New System.Windows.Forms.ToolStripDropDownButton
-        Me.HrgfgToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ÖffnenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SchließenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SusToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
         Me.WebBrowser1 = New System.Windows.Forms.WebBrowser
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -44,18 +44,18 @@ Partial Class Form2
         'ToolStripDropDownButton1
         '
         Me.ToolStripDropDownButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HrgfgToolStripMenuItem, Me.SusToolStripMenuItem, Me.SchließenToolStripMenuItem})
+        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ÖffnenToolStripMenuItem, Me.ToolStripSeparator1, Me.SchließenToolStripMenuItem})
         Me.ToolStripDropDownButton1.Image = CType(resources.GetObject("ToolStripDropDownButton1.Image"), System.Drawing.Image)
         Me.ToolStripDropDownButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
         Me.ToolStripDropDownButton1.Size = New System.Drawing.Size(45, 22)
         Me.ToolStripDropDownButton1.Text = "Datei"
         '
-        'HrgfgToolStripMenuItem
+        'ÖffnenToolStripMenuItem
         '
-        Me.HrgfgToolStripMenuItem.Name = "HrgfgToolStripMenuItem"
-        Me.HrgfgToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.HrgfgToolStripMenuItem.Text = "Öffnen"
+        Me.ÖffnenToolStripMenuItem.Name = "ÖffnenToolStripMenuItem"
+        Me.ÖffnenToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ÖffnenToolStripMenuItem.Text = "Öffnen"
         '
         'SchließenToolStripMenuItem
         '
@@ -63,10 +63,10 @@ Partial Class Form2
         Me.SchließenToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.SchließenToolStripMenuItem.Text = "Schließen"
         '
-        'SusToolStripMenuItem
+        'ToolStripSeparator1
         '
-        Me.SusToolStripMenuItem.Name = "SusToolStripMenuItem"
-        Me.SusToolStripMenuItem.Size = New System.Drawing.Size(149, 6)
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(149, 6)
         '
         'WebBrowser1
         '
@@ -94,8 +94,8 @@ Partial Class Form2
     End Sub
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents HrgfgToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SusToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SchließenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WebBrowser1 As System.Windows.Forms.WebBrowser
 End Class

@@ -1,6 +1,6 @@
 Public Class Form2
 
-    Private Sub HrgfgToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HrgfgToolStripMenuItem.Click
+    Private Sub ÖffnenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÖffnenToolStripMenuItem.Click
         Dim open As New OpenFileDialog
         Dim initialpath As String = open.InitialDirectory.ToString
 

@@ -20,7 +20,7 @@ Public Class Form2Tests
     Sub TesterÖffnenCancelledShowsTheMessage()
         Using window = MainWindow(), tester = OpenTester(window)
             Dim message As String = Nothing
-            Answer(AddressOf tester.HrgfgToolStripMenuItem.PerformClick, AddressOf Cancel, ReadMessage(Sub(m) message = m))
+            Answer(AddressOf tester.ÖffnenToolStripMenuItem.PerformClick, AddressOf Cancel, ReadMessage(Sub(m) message = m))
             Assert.Equal("Sie müssen eine *.html Datei öffnen um diese *.html Datei zu testen.", message)
         End Using
     End Sub
