@@ -48,22 +48,22 @@ Partial Class Form1
         Me.ÖffnenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SpeichernToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SchließenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SusToolStripMenuItem = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
         Me.DruckenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SusToolStripMenuItem1 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator
         Me.KopierenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EinfügenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AusschneidenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SusToolStripMenuItem2 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripSeparator5 = New System.Windows.Forms.ToolStripSeparator
         Me.RückgängigToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.WiederherstellenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SchriftfarbeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SchriftartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.HintergrundfarbeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.SusToolStripMenuItem3 = New System.Windows.Forms.ToolStripSeparator
+        Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator
         Me.PrintDialog1 = New System.Windows.Forms.PrintDialog
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
-        Me.AllesAuasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AllesAuswählenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
         Me.ToolStripDropDownButton3 = New System.Windows.Forms.ToolStripDropDownButton
         Me.ExtrasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -96,7 +96,7 @@ Partial Class Form1
         'ToolStripButton1
         '
         Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ÖffnenToolStripMenuItem, Me.SpeichernToolStripMenuItem, Me.SusToolStripMenuItem, Me.DruckenToolStripMenuItem, Me.SusToolStripMenuItem1, Me.SchließenToolStripMenuItem})
+        Me.ToolStripButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ÖffnenToolStripMenuItem, Me.SpeichernToolStripMenuItem, Me.ToolStripSeparator3, Me.DruckenToolStripMenuItem, Me.ToolStripSeparator4, Me.SchließenToolStripMenuItem})
         Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
         Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton1.Name = "ToolStripButton1"
@@ -106,7 +106,7 @@ Partial Class Form1
         'ToolStripButton2
         '
         Me.ToolStripButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KopierenToolStripMenuItem, Me.EinfügenToolStripMenuItem, Me.AusschneidenToolStripMenuItem, Me.AllesAuasToolStripMenuItem, Me.SusToolStripMenuItem2, Me.RückgängigToolStripMenuItem, Me.WiederherstellenToolStripMenuItem})
+        Me.ToolStripButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KopierenToolStripMenuItem, Me.EinfügenToolStripMenuItem, Me.AusschneidenToolStripMenuItem, Me.AllesAuswählenToolStripMenuItem, Me.ToolStripSeparator5, Me.RückgängigToolStripMenuItem, Me.WiederherstellenToolStripMenuItem})
         Me.ToolStripButton2.Image = CType(resources.GetObject("ToolStripButton2.Image"), System.Drawing.Image)
         Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButton2.Name = "ToolStripButton2"
@@ -116,7 +116,7 @@ Partial Class Form1
         'ToolStripDropDownButton1
         '
         Me.ToolStripDropDownButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SchriftfarbeToolStripMenuItem, Me.SchriftartToolStripMenuItem, Me.SusToolStripMenuItem3, Me.HintergrundfarbeToolStripMenuItem})
+        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SchriftfarbeToolStripMenuItem, Me.SchriftartToolStripMenuItem, Me.ToolStripSeparator6, Me.HintergrundfarbeToolStripMenuItem})
         Me.ToolStripDropDownButton1.Image = CType(resources.GetObject("ToolStripDropDownButton1.Image"), System.Drawing.Image)
         Me.ToolStripDropDownButton1.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
@@ -245,10 +245,10 @@ Partial Class Form1
         Me.SchließenToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.SchließenToolStripMenuItem.Text = "Schließen"
         '
-        'SusToolStripMenuItem
+        'ToolStripSeparator3
         '
-        Me.SusToolStripMenuItem.Name = "SusToolStripMenuItem"
-        Me.SusToolStripMenuItem.Size = New System.Drawing.Size(149, 6)
+        Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
+        Me.ToolStripSeparator3.Size = New System.Drawing.Size(149, 6)
         '
         'DruckenToolStripMenuItem
         '
@@ -256,10 +256,10 @@ Partial Class Form1
         Me.DruckenToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.DruckenToolStripMenuItem.Text = "Drucken"
         '
-        'SusToolStripMenuItem1
+        'ToolStripSeparator4
         '
-        Me.SusToolStripMenuItem1.Name = "SusToolStripMenuItem1"
-        Me.SusToolStripMenuItem1.Size = New System.Drawing.Size(149, 6)
+        Me.ToolStripSeparator4.Name = "ToolStripSeparator4"
+        Me.ToolStripSeparator4.Size = New System.Drawing.Size(149, 6)
         '
         'KopierenToolStripMenuItem
         '
@@ -279,10 +279,10 @@ Partial Class Form1
         Me.AusschneidenToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.AusschneidenToolStripMenuItem.Text = "Ausschneiden"
         '
-        'SusToolStripMenuItem2
+        'ToolStripSeparator5
         '
-        Me.SusToolStripMenuItem2.Name = "SusToolStripMenuItem2"
-        Me.SusToolStripMenuItem2.Size = New System.Drawing.Size(163, 6)
+        Me.ToolStripSeparator5.Name = "ToolStripSeparator5"
+        Me.ToolStripSeparator5.Size = New System.Drawing.Size(163, 6)
         '
         'RückgängigToolStripMenuItem
         '
@@ -314,20 +314,20 @@ Partial Class Form1
         Me.HintergrundfarbeToolStripMenuItem.Size = New System.Drawing.Size(168, 22)
         Me.HintergrundfarbeToolStripMenuItem.Text = "Hintergrundfarbe"
         '
-        'SusToolStripMenuItem3
+        'ToolStripSeparator6
         '
-        Me.SusToolStripMenuItem3.Name = "SusToolStripMenuItem3"
-        Me.SusToolStripMenuItem3.Size = New System.Drawing.Size(165, 6)
+        Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
+        Me.ToolStripSeparator6.Size = New System.Drawing.Size(165, 6)
         '
         'PrintDialog1
         '
         Me.PrintDialog1.UseEXDialog = True
         '
-        'AllesAuasToolStripMenuItem
+        'AllesAuswählenToolStripMenuItem
         '
-        Me.AllesAuasToolStripMenuItem.Name = "AllesAuasToolStripMenuItem"
-        Me.AllesAuasToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
-        Me.AllesAuasToolStripMenuItem.Text = "Alles Auswählen"
+        Me.AllesAuswählenToolStripMenuItem.Name = "AllesAuswählenToolStripMenuItem"
+        Me.AllesAuswählenToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
+        Me.AllesAuswählenToolStripMenuItem.Text = "Alles Auswählen"
         '
         'ToolStripSeparator2
         '
@@ -399,23 +399,23 @@ Partial Class Form1
     Friend WithEvents HilfeToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ÖffnenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SpeichernToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SusToolStripMenuItem As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents SchließenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DruckenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SusToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents KopierenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EinfügenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AusschneidenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SusToolStripMenuItem2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents RückgängigToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents WiederherstellenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SchriftfarbeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SchriftartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents SusToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents HintergrundfarbeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
-    Friend WithEvents AllesAuasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AllesAuswählenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripDropDownButton3 As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents ExtrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator

@@ -201,7 +201,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub AllesAuasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllesAuasToolStripMenuItem.Click
+    Private Sub AllesAuswählenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AllesAuswählenToolStripMenuItem.Click
         RichTextBox1.SelectAll()
 
     End Sub

@@ -142,7 +142,7 @@ Public Class Form1Tests
         Using window = MainWindow()
             window.RichTextBox1.Text = "eins zwei"
             window.RichTextBox1.Select(0, 0)
-            window.AllesAuasToolStripMenuItem.PerformClick()
+            window.AllesAuswählenToolStripMenuItem.PerformClick()
             Assert.Equal("eins zwei", window.RichTextBox1.SelectedText)
         End Using
     End Sub
