@@ -29,10 +29,10 @@ Partial Class Form1
         Me.RichTextBox1 = New System.Windows.Forms.RichTextBox
         Me.SaveFileDialog1 = New System.Windows.Forms.SaveFileDialog
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripDropDownButton
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripDropDownButton
-        Me.ToolStripDropDownButton1 = New System.Windows.Forms.ToolStripDropDownButton
-        Me.ToolStripDropDownButton2 = New System.Windows.Forms.ToolStripButton
+        Me.DateiToolStripDropDownButton = New System.Windows.Forms.ToolStripDropDownButton
+        Me.BearbeitenToolStripDropDownButton = New System.Windows.Forms.ToolStripDropDownButton
+        Me.FormatToolStripDropDownButton = New System.Windows.Forms.ToolStripDropDownButton
+        Me.FragezeichenToolStripButton = New System.Windows.Forms.ToolStripButton
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip
         Me.NeuToolStripButton = New System.Windows.Forms.ToolStripButton
@@ -65,8 +65,8 @@ Partial Class Form1
         Me.PrintDocument1 = New System.Drawing.Printing.PrintDocument
         Me.AllesAuswählenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
-        Me.ToolStripDropDownButton3 = New System.Windows.Forms.ToolStripDropDownButton
-        Me.ExtrasToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExtrasToolStripDropDownButton = New System.Windows.Forms.ToolStripDropDownButton
+        Me.HTMLTesterToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ToolStrip1.SuspendLayout()
         Me.ToolStrip2.SuspendLayout()
@@ -86,51 +86,51 @@ Partial Class Form1
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripDropDownButton1, Me.ToolStripDropDownButton3, Me.ToolStripSeparator2, Me.ToolStripDropDownButton2})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DateiToolStripDropDownButton, Me.BearbeitenToolStripDropDownButton, Me.FormatToolStripDropDownButton, Me.ExtrasToolStripDropDownButton, Me.ToolStripSeparator2, Me.FragezeichenToolStripButton})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.Size = New System.Drawing.Size(754, 25)
         Me.ToolStrip1.TabIndex = 1
         Me.ToolStrip1.Text = "ToolStrip1"
         '
-        'ToolStripButton1
+        'DateiToolStripDropDownButton
         '
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ÖffnenToolStripMenuItem, Me.SpeichernToolStripMenuItem, Me.ToolStripSeparator3, Me.DruckenToolStripMenuItem, Me.ToolStripSeparator4, Me.SchließenToolStripMenuItem})
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(45, 22)
-        Me.ToolStripButton1.Text = "Datei"
+        Me.DateiToolStripDropDownButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.DateiToolStripDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ÖffnenToolStripMenuItem, Me.SpeichernToolStripMenuItem, Me.ToolStripSeparator3, Me.DruckenToolStripMenuItem, Me.ToolStripSeparator4, Me.SchließenToolStripMenuItem})
+        Me.DateiToolStripDropDownButton.Image = CType(resources.GetObject("DateiToolStripDropDownButton.Image"), System.Drawing.Image)
+        Me.DateiToolStripDropDownButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.DateiToolStripDropDownButton.Name = "DateiToolStripDropDownButton"
+        Me.DateiToolStripDropDownButton.Size = New System.Drawing.Size(45, 22)
+        Me.DateiToolStripDropDownButton.Text = "Datei"
         '
-        'ToolStripButton2
+        'BearbeitenToolStripDropDownButton
         '
-        Me.ToolStripButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KopierenToolStripMenuItem, Me.EinfügenToolStripMenuItem, Me.AusschneidenToolStripMenuItem, Me.AllesAuswählenToolStripMenuItem, Me.ToolStripSeparator5, Me.RückgängigToolStripMenuItem, Me.WiederherstellenToolStripMenuItem})
-        Me.ToolStripButton2.Image = CType(resources.GetObject("ToolStripButton2.Image"), System.Drawing.Image)
-        Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton2.Name = "ToolStripButton2"
-        Me.ToolStripButton2.Size = New System.Drawing.Size(72, 22)
-        Me.ToolStripButton2.Text = "Bearbeiten"
+        Me.BearbeitenToolStripDropDownButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.BearbeitenToolStripDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KopierenToolStripMenuItem, Me.EinfügenToolStripMenuItem, Me.AusschneidenToolStripMenuItem, Me.AllesAuswählenToolStripMenuItem, Me.ToolStripSeparator5, Me.RückgängigToolStripMenuItem, Me.WiederherstellenToolStripMenuItem})
+        Me.BearbeitenToolStripDropDownButton.Image = CType(resources.GetObject("BearbeitenToolStripDropDownButton.Image"), System.Drawing.Image)
+        Me.BearbeitenToolStripDropDownButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.BearbeitenToolStripDropDownButton.Name = "BearbeitenToolStripDropDownButton"
+        Me.BearbeitenToolStripDropDownButton.Size = New System.Drawing.Size(72, 22)
+        Me.BearbeitenToolStripDropDownButton.Text = "Bearbeiten"
         '
-        'ToolStripDropDownButton1
+        'FormatToolStripDropDownButton
         '
-        Me.ToolStripDropDownButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SchriftfarbeToolStripMenuItem, Me.SchriftartToolStripMenuItem, Me.ToolStripSeparator6, Me.HintergrundfarbeToolStripMenuItem})
-        Me.ToolStripDropDownButton1.Image = CType(resources.GetObject("ToolStripDropDownButton1.Image"), System.Drawing.Image)
-        Me.ToolStripDropDownButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
-        Me.ToolStripDropDownButton1.Size = New System.Drawing.Size(54, 22)
-        Me.ToolStripDropDownButton1.Text = "Format"
+        Me.FormatToolStripDropDownButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.FormatToolStripDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SchriftfarbeToolStripMenuItem, Me.SchriftartToolStripMenuItem, Me.ToolStripSeparator6, Me.HintergrundfarbeToolStripMenuItem})
+        Me.FormatToolStripDropDownButton.Image = CType(resources.GetObject("FormatToolStripDropDownButton.Image"), System.Drawing.Image)
+        Me.FormatToolStripDropDownButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.FormatToolStripDropDownButton.Name = "FormatToolStripDropDownButton"
+        Me.FormatToolStripDropDownButton.Size = New System.Drawing.Size(54, 22)
+        Me.FormatToolStripDropDownButton.Text = "Format"
         '
-        'ToolStripDropDownButton2
+        'FragezeichenToolStripButton
         '
-        Me.ToolStripDropDownButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripDropDownButton2.Image = CType(resources.GetObject("ToolStripDropDownButton2.Image"), System.Drawing.Image)
-        Me.ToolStripDropDownButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripDropDownButton2.Name = "ToolStripDropDownButton2"
-        Me.ToolStripDropDownButton2.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripDropDownButton2.Text = "?"
+        Me.FragezeichenToolStripButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.FragezeichenToolStripButton.Image = CType(resources.GetObject("FragezeichenToolStripButton.Image"), System.Drawing.Image)
+        Me.FragezeichenToolStripButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.FragezeichenToolStripButton.Name = "FragezeichenToolStripButton"
+        Me.FragezeichenToolStripButton.Size = New System.Drawing.Size(23, 22)
+        Me.FragezeichenToolStripButton.Text = "?"
         '
         'OpenFileDialog1
         '
@@ -334,21 +334,21 @@ Partial Class Form1
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
         '
-        'ToolStripDropDownButton3
+        'ExtrasToolStripDropDownButton
         '
-        Me.ToolStripDropDownButton3.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripDropDownButton3.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExtrasToolStripMenuItem})
-        Me.ToolStripDropDownButton3.Image = CType(resources.GetObject("ToolStripDropDownButton3.Image"), System.Drawing.Image)
-        Me.ToolStripDropDownButton3.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripDropDownButton3.Name = "ToolStripDropDownButton3"
-        Me.ToolStripDropDownButton3.Size = New System.Drawing.Size(51, 22)
-        Me.ToolStripDropDownButton3.Text = "Extras"
+        Me.ExtrasToolStripDropDownButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ExtrasToolStripDropDownButton.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HTMLTesterToolStripMenuItem})
+        Me.ExtrasToolStripDropDownButton.Image = CType(resources.GetObject("ExtrasToolStripDropDownButton.Image"), System.Drawing.Image)
+        Me.ExtrasToolStripDropDownButton.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ExtrasToolStripDropDownButton.Name = "ExtrasToolStripDropDownButton"
+        Me.ExtrasToolStripDropDownButton.Size = New System.Drawing.Size(51, 22)
+        Me.ExtrasToolStripDropDownButton.Text = "Extras"
         '
-        'ExtrasToolStripMenuItem
+        'HTMLTesterToolStripMenuItem
         '
-        Me.ExtrasToolStripMenuItem.Name = "ExtrasToolStripMenuItem"
-        Me.ExtrasToolStripMenuItem.Size = New System.Drawing.Size(248, 22)
-        Me.ExtrasToolStripMenuItem.Text = "HTML Tester (Internet Explorer 8)"
+        Me.HTMLTesterToolStripMenuItem.Name = "HTMLTesterToolStripMenuItem"
+        Me.HTMLTesterToolStripMenuItem.Size = New System.Drawing.Size(248, 22)
+        Me.HTMLTesterToolStripMenuItem.Text = "HTML Tester (Internet Explorer 8)"
         '
         'NotifyIcon1
         '
@@ -381,11 +381,11 @@ Partial Class Form1
     Friend WithEvents RichTextBox1 As System.Windows.Forms.RichTextBox
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents DateiToolStripDropDownButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents BearbeitenToolStripDropDownButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents FormatToolStripDropDownButton As System.Windows.Forms.ToolStripDropDownButton
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents FragezeichenToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
     Friend WithEvents NeuToolStripButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents ÖffnenToolStripButton As System.Windows.Forms.ToolStripButton
@@ -416,8 +416,8 @@ Partial Class Form1
     Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
     Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
     Friend WithEvents AllesAuswählenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripDropDownButton3 As System.Windows.Forms.ToolStripDropDownButton
-    Friend WithEvents ExtrasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtrasToolStripDropDownButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents HTMLTesterToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
 

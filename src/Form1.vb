@@ -206,7 +206,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ExtrasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExtrasToolStripMenuItem.Click
+    Private Sub HTMLTesterToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HTMLTesterToolStripMenuItem.Click
         ' Form2 is the default instance, so repeated clicks show the same window. After it is
         ' closed, a new one is created.
         Form2.Show()
@@ -234,7 +234,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripDropDownButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripDropDownButton2.Click
+    Private Sub FragezeichenToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FragezeichenToolStripButton.Click
         MsgBox(Text)
 
     End Sub

@@ -183,7 +183,7 @@ Public Class Form1Tests
     <Fact>
     Sub InfoAndQuestionMarkShowTheProgramsName()
         Using window = MainWindow()
-            For Each button As ToolStripItem In {window.HilfeToolStripButton, window.ToolStripDropDownButton2}
+            For Each button As ToolStripItem In {window.HilfeToolStripButton, window.FragezeichenToolStripButton}
                 Dim message As String = Nothing
                 Answer(AddressOf button.PerformClick, ReadMessage(Sub(m) message = m))
                 Assert.Equal("sys™ SimpleWriter", message)

@@ -2,7 +2,7 @@ Public Class Form2Tests
 
     ''' <summary>Opens the HTML tester through the main window's Extras menu.</summary>
     Private Function OpenTester(ByVal window As Form1) As Form2
-        window.ExtrasToolStripMenuItem.PerformClick()
+        window.HTMLTesterToolStripMenuItem.PerformClick()
         Return Application.OpenForms.OfType(Of Form2)().Single()
     End Function
 
